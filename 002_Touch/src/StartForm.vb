@@ -98,19 +98,8 @@ Partial Public Class StartForm
     Private initCapsLockState As String ' Holds the state of caps lock from the beginning of the course  
     Private InitNumLockState As String ' Holds the state of num lock from the beginning of the course
 
-    ' declarations for system beeps 
-    Enum SoundOptions ' options for system beep
-        ''' <summary>
-        ''' The values are set explicitly so each option keeps its number if members are reordered
-        ''' or new ones are inserted.
-        ''' </summary>
-        SuccessSound = 0
-        ErrorSound = 1
-        OpenFailure = 2
-        WarningSound = 3
-    End Enum
     ''' <summary>
-    ''' Until it is assigned, SoundID holds 0, which is SuccessSound.
+    ''' Until it is assigned, SoundID holds 0, which is Beep.
     ''' </summary>
     Private SoundID As SoundOptions ' declare enumerated type variable SoundID 
 
