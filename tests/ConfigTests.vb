@@ -15,9 +15,7 @@ Public Class ConfigTests
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
-            f.Close()
-        Next
+        Ui.EndForms(TouchConfig.My.MyProject.Forms)
         File.Delete(IniFile)
     End Sub
 

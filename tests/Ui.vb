@@ -20,8 +20,8 @@ Public Module Ui
     End Sub
 
     Private Sub Pump_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Pump.Tick
-        Dim top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal)
-        If top Is Nothing OrElse Handled.Contains(top) Then
+        Dim top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not Handled.Contains(f))
+        If top Is Nothing Then
             Waiting = Now
         ElseIf Answers.Count > 0 Then
             Handled.Add(top)
@@ -122,6 +122,17 @@ Public Module Ui
         Assert.Equal("", came)
     End Sub
 
+    ''' <summary>Ends a program's forms, the default instances of its My.Forms first let go of their
+    ''' owner (as they are when the program ends), so that none is left to its finalizer.</summary>
+    Public Sub EndForms(ByVal myForms As Object)
+        Dim fields = myForms.GetType.GetFields(BindingFlags.Instance Or BindingFlags.Public Or BindingFlags.NonPublic).
+                     Where(Function(field) GetType(Form).IsAssignableFrom(field.FieldType)).ToList()
+        Dim forms = fields.Select(Function(field) CType(field.GetValue(myForms), Form)).Where(Function(f) f IsNot Nothing AndAlso Not f.IsDisposed).ToList()
+        forms.ForEach(Sub(f) f.Owner = Nothing)
+        forms.ForEach(Sub(f) f.Dispose())
+        fields.ForEach(Sub(field) field.SetValue(myForms, Nothing))
+    End Sub
+
     ''' <summary>Runs the message loop for a while, for timers and background work.</summary>
     Public Sub Wait(ByVal milliseconds As Integer)
         Dim until As Date = Now.AddMilliseconds(milliseconds)
@@ -134,7 +145,7 @@ Public Module Ui
     ''' <summary>Raises one of a control's events through its protected On... method, as the
     ''' user's mouse or keyboard does.</summary>
     Public Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
-        Dim method As MethodInfo = GetType(Control).GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim method As MethodInfo = c.GetType.GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance)
         method.Invoke(c, New Object() {e})
     End Sub
 
