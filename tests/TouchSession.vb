@@ -31,10 +31,12 @@ Public MustInherit Class TouchSession
         File.Delete(IniFile)
     End Sub
 
-    ''' <summary>Touch.ini in the program folder, with the default folders.</summary>
-    Protected Sub WriteIni(ByVal ParamArray lines() As String)
-        File.WriteAllLines(IniFile, lines.Concat({"CoursesPath=" & Folder & "\Courses", "TestsPath=" & Folder & "\Tests",
-                                                  "StudentDataPath=" & Folder & "\Data"}))
+    ''' <summary>Touch.ini in the program folder as TouchConfig writes it, with the given lines before
+    ''' the defaults: the first line of a key is the one read.</summary>
+    Protected Sub WriteIni(ByVal ParamArray changes() As String)
+        File.WriteAllLines(IniFile, changes.Concat({"UsageMode=Private", "CourseName=Course01", "RepeatNumber=1", "BeepOnError=Y",
+                                                    "ForceLogin=N", "Sound=Beep1", "CoursesPath=" & Folder & "\Courses",
+                                                    "TestsPath=" & Folder & "\Tests", "StudentDataPath=" & Folder & "\Data"}))
     End Sub
 
     ''' <summary>Starts Touch, goes on evaluating, then gives the answers to the dialogs that follow.</summary>
