@@ -4,7 +4,8 @@ Public Class LastResultsForm
     ''' Shows the student's last record (TmpRecord: date, time, exercise, keystrokes, errors, speed,
     ''' maximum speed) and carries on at its exercise.
     ''' </summary>
-    Private Sub LastResultsForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub LastResultsForm_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Visible Then Exit Sub
         Dim S() As String = TmpRecord.Split(","c)
         ResultsLabel.Text = "Date: " & S(0).Trim & NL & "Time: " & S(1).Trim & NL & _
                             "Exercise: " & S(2).Trim & NL & "Keystrokes: " & S(3).Trim & NL & _

@@ -1,6 +1,7 @@
 Public Class NewCourseForm
 
-    Private Sub NewCourseForm_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
+    Private Sub NewCourseForm_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
+        If Not Visible Then Exit Sub
         GetFiles(CourseListBox, CoursesPath)
     End Sub
 
