@@ -7,8 +7,14 @@ Public Class StartTests
     Inherits TouchSession
 
     <Fact>
-    Public Sub Start_GoesOnEvaluatingLoadsTheCourseAndShowsTheWelcome()
-        Dim form = Start()
+    Public Sub Start_OffersRegistrationGoesOnEvaluatingLoadsTheCourseAndShowsTheWelcome()
+        Ui.Answer(Sub(f)
+                      Ui.Click("RegisterButton")(f)
+                      Ui.Click("EvaluateButton")(f)
+                  End Sub, Ui.Click("CancelButn"))
+        Dim form As StartForm = Touch.My.MyProject.Forms.StartForm
+        form.Show()
+        Ui.Settle()
         Assert.Equal(1, Touch.My.MySettings.Default.UsageCount1)
         Assert.True(Evaluation)
         Assert.StartsWith("Evaluating TOUCH.  You have used this software 1/10 times.", form.RegistrationLabel.Text)
@@ -137,8 +143,9 @@ Public Class StartTests
         form.ConfigurationOptionsToolStripMenuItem.PerformClick()
         Ui.Wait(1000)   ' till the new process runs mono
         Dim started = Process.GetProcesses().Where(Function(p) Not before.Contains(p.Id)).ToList()
-        Assert.Contains(started, Function(p) File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("TouchConfig.exe"))
+        Dim runsTouchConfig As Boolean = started.Any(Function(p) File.ReadAllText("/proc/" & p.Id & "/cmdline").Contains("TouchConfig.exe"))
         started.ForEach(Sub(p) p.Kill())
+        Assert.True(runsTouchConfig)
         form.Close()
 
         Dim config As TouchConfig.TouchConfigForm = TouchConfig.My.MyProject.Forms.TouchConfigForm

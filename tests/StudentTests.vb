@@ -102,6 +102,7 @@ Public Class StudentTests
                       Dim test As TestForm = CType(f, TestForm)
                       listed = test.ListBox1.Items.Cast(Of String).OrderBy(Function(t) t).ToArray()
                       test.ListBox1.SelectedItem = "HomeKeysTest"
+                      Assert.Equal("HomeKeysTest", test.ListBox1.SelectedItem)
                       preview = test.ViewBox.Text
                       words = test.WordCountLabel.Text
                       test.StartTestButton.PerformClick()

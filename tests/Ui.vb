@@ -2,11 +2,13 @@ Imports System.Reflection
 
 ''' <summary>
 ''' Answers the programs' modal dialogs as a user would: each queued answer acts on the next
-''' dialog that opens. A dialog that opens with no answer waiting is noted and closed.
+''' dialog that opens. A dialog that opens with no answer waiting, or that its answer leaves open,
+''' is noted and closed after two seconds.
 ''' </summary>
 Public Module Ui
     Private ReadOnly Answers As New Queue(Of Action(Of Form))
     Private ReadOnly Handled As New List(Of Form)
+    Private ReadOnly AnsweredAt As New Dictionary(Of Form, Date)
     Public ReadOnly Messages As New List(Of String)
     Public ReadOnly Unexpected As New List(Of String)
     Private WithEvents Pump As New Timer With {.Interval = 20}
@@ -20,7 +22,13 @@ Public Module Ui
     End Sub
 
     Private Sub Pump_Tick(ByVal sender As Object, ByVal e As EventArgs) Handles Pump.Tick
-        Dim top As Form = Application.OpenForms.Cast(Of Form).LastOrDefault(Function(f) f.Visible AndAlso f.Modal AndAlso Not Handled.Contains(f))
+        Dim open = Application.OpenForms.Cast(Of Form).Where(Function(f) f.Visible AndAlso f.Modal).ToList()
+        For Each stuck In open.Where(Function(f) AnsweredAt.ContainsKey(f) AndAlso (Now - AnsweredAt(f)).TotalSeconds > 2).ToList()
+            AnsweredAt.Remove(stuck)
+            Unexpected.Add(stuck.Text & ": left open")
+            stuck.Close()
+        Next
+        Dim top As Form = open.LastOrDefault(Function(f) Not Handled.Contains(f))
         If top Is Nothing Then
             Waiting = Now
         ElseIf Answers.Count > 0 Then
@@ -34,6 +42,7 @@ Public Module Ui
                                                Unexpected.Add(top.Text & ": " & ex.ToString)
                                                top.Close()
                                            End Try
+                                           If top.Visible Then AnsweredAt(top) = Now
                                        End Sub))
         ElseIf (Now - Waiting).TotalSeconds > 2 Then
             Handled.Add(top)
@@ -45,6 +54,7 @@ Public Module Ui
     ''' <summary>A dialog that was answered and hides may open again and be answered anew.</summary>
     Private Sub Hidden(ByVal sender As Object, ByVal e As EventArgs)
         Handled.Remove(CType(sender, Form))
+        AnsweredAt.Remove(CType(sender, Form))
         RemoveHandler CType(sender, Form).VisibleChanged, AddressOf Hidden
     End Sub
 
