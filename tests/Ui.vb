@@ -10,7 +10,7 @@ Public Module Ui
     Private ReadOnly Handled As New List(Of Form)
     Private ReadOnly AnsweredAt As New Dictionary(Of Form, Date)
     Public ReadOnly Messages As New List(Of String)
-    Public ReadOnly Unexpected As New List(Of String)
+    Private ReadOnly Unexpected As New List(Of String)
     Private WithEvents Pump As New Timer With {.Interval = 20}
     Private Waiting As Date = Now
 
@@ -59,7 +59,7 @@ Public Module Ui
     End Sub
 
     ''' <summary>The text of a message box (Mono's MessageBoxForm), or the form's own text.</summary>
-    Public Function MessageText(ByVal f As Form) As String
+    Private Function MessageText(ByVal f As Form) As String
         Dim field As FieldInfo = f.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Return If(field Is Nothing, f.Text, CStr(field.GetValue(f)))
     End Function
