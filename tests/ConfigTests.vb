@@ -27,35 +27,36 @@ Public Class ConfigTests
     End Function
 
     <Fact>
-    Public Sub Open_ReadsTouchIniIntoTheFieldsAndSelectsTheCourse()
-        Dim form = Open("[Touch Typing Options]", "UsageMode=Public", "CourseName=course02", "RepeatNumber=3",
-                        "BeepOnError=No", "ForceLogin=yes", "Sound=Beep2",
-                        "CoursesPath=" & Folder & "\Courses\", "TestsPath=" & Folder & "\Tests",
-                        "StudentDataPath=" & Folder & "\Data\", "UsageMode=Private")
+    Public Sub Open_ReadsTheShippedTouchIniIntoTheFieldsAndSelectsTheCourse()
+        File.Copy(Path.Combine(Folder, "Shipped", "Touch.ini"), IniFile)
+        Dim form = Open()
         Ui.Settle()
-        Assert.Equal("Public", form.UsageModeComboBox.Text)   ' the first of two UsageMode lines
-        Assert.Equal(3D, form.RepeatNumNumericUpDown.Value)
-        Assert.False(form.BeepOnErrorCheckBox.Checked)
-        Assert.True(form.ForceLoginCheckBox.Checked)
-        Assert.Equal("Beep2", form.SoundComboBox.Text)
-        Assert.Equal(Folder & "\Courses", form.CoursesPathTextBox.Text)   ' trailing backslash dropped
-        Assert.Equal(Folder & "\Tests", form.TestsPathTextBox.Text)
-        Assert.Equal(Folder & "\Data", form.DataPathTextBox.Text)
+        Assert.Equal("Private", form.UsageModeComboBox.Text)
+        Assert.Equal(1D, form.RepeatNumNumericUpDown.Value)
+        Assert.True(form.BeepOnErrorCheckBox.Checked)
+        Assert.False(form.ForceLoginCheckBox.Checked)
+        Assert.Equal("Beep1", form.SoundComboBox.Text)
+        Assert.Equal(".\Courses", form.CoursesPathTextBox.Text)
+        Assert.Equal(".\Tests", form.TestsPathTextBox.Text)
+        Assert.Equal(".\Data", form.DataPathTextBox.Text)
         Assert.Equal({"Course01", "Course02"}, form.CrsListBox.Items.Cast(Of String).OrderBy(Function(s) s))
-        Assert.Equal("Course02", form.CrsListBox.SelectedItem)
+        Assert.Equal("Course01", form.CrsListBox.SelectedItem)
     End Sub
 
     <Fact>
-    Public Sub Open_OutOfRangeRepeatEmptyFlagAndSoundFileRules()
+    Public Sub Open_FirstLineOfAKeyOutOfRangeRepeatEmptyFlagAndSoundFileRules()
         Dim wav As String = Path.Combine(Folder, "Chime.wav")
         File.WriteAllBytes(wav, New Byte() {0})
-        Dim form = Open("RepeatNumber=11", "BeepOnError=", "ForceLogin=N", "Sound=" & wav,
-                        "CoursesPath=" & Folder & "\Courses")
+        Dim form = Open("UsageMode=Public", "CourseName=course02", "RepeatNumber=11", "BeepOnError=No", "ForceLogin=",
+                        "Sound=" & wav, "CoursesPath=" & Folder & "\Courses\", "UsageMode=Private")
         Ui.Settle()
+        Assert.Equal("Public", form.UsageModeComboBox.Text)   ' the first of two UsageMode lines
         Assert.Equal(1D, form.RepeatNumNumericUpDown.Value)
-        Assert.True(form.BeepOnErrorCheckBox.Checked)   ' an empty value keeps the default
-        Assert.False(form.ForceLoginCheckBox.Checked)
+        Assert.False(form.BeepOnErrorCheckBox.Checked)
+        Assert.True(form.ForceLoginCheckBox.Checked)   ' an empty value keeps the default
         Assert.Equal(wav, form.SoundFileTextBox.Text)
+        Assert.Equal(Folder & "\Courses", form.CoursesPathTextBox.Text)   ' trailing backslash dropped
+        Assert.Equal("Course02", form.CrsListBox.SelectedItem)
         Assert.Null(GetIniString("TestsPath=", IniFile))
     End Sub
 
