@@ -45,6 +45,18 @@ Public Class ExerciseTests
         Assert.Equal(Color.Yellow, form.ButtonH.BackColor)        ' the exercise's keys
         Assert.Equal(Color.Yellow, form.ButtonSemiColon.BackColor)
         Assert.Equal(Control.DefaultBackColor, form.ButtonQ.BackColor)
+
+        For Each typed In {"3", "4"}                  ' typed, then Return: the next showing has it selected
+            Ui.Answer(Sub(f)
+                          Dim box As TextBox = CType(Ui.Find(f, "ExNumTextBox"), TextBox)
+                          Assert.Same(box, f.ActiveControl)
+                          box.SelectedText = typed
+                          Ui.Raise(f, "ProcessDialogKey", Keys.Enter)
+                      End Sub)
+            form.StartButton.PerformClick()
+            Ui.Settle()
+            Assert.Equal(CInt(typed), ExerNum)
+        Next
     End Sub
 
     <Fact>
@@ -97,6 +109,12 @@ Public Class ExerciseTests
         Assert.StartsWith("You are striking the gh keys well.", question)
         Assert.Equal(3, ExerNum)
         Assert.Equal(Exercise(3), form.DisplayExercise.Text)
+
+        Ui.Press(form.DisplayExercise, "AL")
+        Ui.Answer(ReadResults(New List(Of String)))   ' a stop before the end asks nothing
+        form.StopButton.PerformClick()
+        Ui.Settle()
+        Assert.Equal(3, ExerNum)
     End Sub
 
     <Fact>
@@ -147,7 +165,11 @@ Public Class ExerciseTests
     <Fact>
     Public Sub Next_GoesToTheNextExerciseAndWrapsAfterTheLast()
         Dim form = Start()
-        StartExercise(form, 5)
+        StartExercise(form, 4)
+        Ui.Press(form.DisplayExercise, "456")
+        Assert.Equal(Color.YellowGreen, form.ButtonSpace.BackColor)
+        form.NextButton.PerformClick()
+        Assert.Equal(Control.DefaultBackColor, form.ButtonSpace.BackColor)   ' the next key is put out
         form.NextButton.PerformClick()
         Assert.Equal(1, ExerNum)
         form.mnuNextEx.PerformClick()

@@ -13,6 +13,17 @@ Public Class StudentTests
         Return Ui.Enter("NameTextBox", name, "OKButton")
     End Function
 
+    ''' <summary>Closes the print preview once its pages are drawn, or after five seconds.</summary>
+    Private Function ClosePreviewWhen(ByVal drawn As Func(Of Boolean)) As Action(Of Form)
+        Return Sub(f)
+                   Dim until As Date = Now.AddSeconds(5)
+                   Do Until drawn() OrElse Now > until
+                       Ui.Wait(20)
+                   Loop
+                   f.Close()
+               End Sub
+    End Function
+
     Private Function ReadLastResults(ByVal shown As List(Of String)) As Action(Of Form)
         Return Sub(f)
                    shown.Add(CType(f, LastResultsForm).ResultsLabel.Text)
@@ -64,6 +75,12 @@ Public Class StudentTests
         Ui.Settle()
         Assert.Equal("Name: Bob", form.NameDisplay.Text)
         Assert.Equal(Exercise(3), form.DisplayExercise.Text)
+
+        File.WriteAllLines(Path.Combine(DataFolder, "Student-Al"), {Header, "02-12-2026, 10:20 AM,2,240,12,18,22"})
+        Ui.Answer(LogIn("Al"), Ui.Click("OKButton"))
+        form.mnuName.PerformClick()
+        Ui.Settle()
+        Assert.Equal(Exercise(2), form.DisplayExercise.Text)   ' carries on at Al's exercise
     End Sub
 
     <Fact>
@@ -133,13 +150,7 @@ Public Class StudentTests
         Dim form = Start()
         Dim pages As New List(Of Boolean)
         AddHandler form.PrintDocument1.PrintPage, Sub(sender, e) pages.Add(e.HasMorePages)
-        Ui.Answer(LogIn("Eve"), Sub(f)
-                                    Dim until As Date = Now.AddSeconds(5)
-                                    Do While pages.Count < 2 AndAlso Now < until
-                                        Ui.Wait(20)
-                                    Loop
-                                    f.Close()
-                                End Sub)
+        Ui.Answer(LogIn("Eve"), ClosePreviewWhen(Function() pages.Count >= 2))
         form.PrintPreviewToolStripMenuItem.PerformClick()
         Ui.Settle()
         Assert.Equal({True, False}, pages)
@@ -152,14 +163,28 @@ Public Class StudentTests
     End Sub
 
     <Fact>
-    Public Sub Print_SendsTheReportToThePrinter()
+    Public Sub Print_SendsTheReportToThePrinterAlsoAfterAPreview()
         File.WriteAllLines(Path.Combine(DataFolder, "Student-Flo"), {Header, "01-12-2026, 09:10 AM,1,200,10,20,24"})
         Dim form = Start()
         Dim pages As Integer = 0
         AddHandler form.PrintDocument1.PrintPage, Sub(sender, e) pages += 1
-        Ui.Answer(LogIn("Flo"), Ui.Click("OK"))
+        Ui.Answer(LogIn("Flo"), ClosePreviewWhen(Function() pages > 0))
+        form.PrintPreviewToolStripMenuItem.PerformClick()
+        Ui.Settle()
+        Dim jobs As Integer = PrintJobs()
+        pages = 0
+        Ui.Answer(Ui.Click("OK"))
         form.PrintToolStripMenuItem.PerformClick()
         Ui.Settle()
         Assert.Equal(1, pages)
+        Assert.Equal(jobs + 1, PrintJobs())
     End Sub
+
+    ''' <summary>The number of jobs that the PDF printer of CUPS has taken.</summary>
+    Private Function PrintJobs() As Integer
+        Dim lpstat As Process = Process.Start(New ProcessStartInfo("lpstat", "-W all -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+        Dim listed As String = lpstat.StandardOutput.ReadToEnd()
+        lpstat.WaitForExit()
+        Return listed.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+    End Function
 End Class

@@ -152,9 +152,9 @@ Public Module Ui
         Loop
     End Sub
 
-    ''' <summary>Raises one of a control's events through its protected On... method, as the
-    ''' user's mouse or keyboard does.</summary>
-    Public Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As EventArgs)
+    ''' <summary>Raises one of a control's events through its protected On... method, or a
+    ''' dialog's key through ProcessDialogKey, as the user's mouse or keyboard does.</summary>
+    Public Sub Raise(ByVal c As Control, ByVal onEvent As String, ByVal e As Object)
         Dim method As MethodInfo = c.GetType.GetMethod(onEvent, BindingFlags.NonPublic Or BindingFlags.Instance)
         method.Invoke(c, New Object() {e})
     End Sub

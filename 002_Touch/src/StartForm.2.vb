@@ -461,11 +461,10 @@ evrnm:
     End Sub
 
     Private Sub ShowNextKey()
-        Dim ch As String
 
-        ch = Exercise(ExerNum).Substring(CharCount, 1)
+        ExerciseChar = Exercise(ExerNum).Substring(CharCount, 1)
         If AdvOption.Checked = False Then
-            loadGuideKeys(ch, Color.YellowGreen)
+            loadGuideKeys(ExerciseChar, Color.YellowGreen)
         End If
         DisplayExercise.Focus()
         If NewLineFlag Then
@@ -585,6 +584,7 @@ evrnm:
         If ForceLoginOpt And Not LoggedIn Then
             StartButtonFlag = True ' ensure the start excercise following log in is started by the user clicking the start button...!
             mnuName.PerformClick()
+            StartButtonFlag = False
             If Not LoggedIn Then ' can only happen if user clicks cancel on the login form!!!!
                 Exit Sub
             Else

@@ -169,6 +169,7 @@ Partial Public Class StartForm
       If NextEx Then
         ExerNum = ExerNum + 1
         StartFlag = 4
+        NextEx = False
       Else
         If Repeatex Then StartFlag = 6
       End If
@@ -399,6 +400,7 @@ Partial Public Class StartForm
       PrintPreviewDialog1.Document = PrintDocument1
 
       'Call the showdialog to display the print preview dialog.
+      PrintDocument1.PrintController = New StandardPrintController()
       PrintPreviewDialog1.ShowDialog()
     Catch ex As Exception
       MessageBox.Show(ex.Message, MsgBoxTitle, MessageBoxButtons.OK, MessageBoxIcon.Information)
@@ -444,6 +446,7 @@ Partial Public Class StartForm
           Exit Sub
         End If
 
+        PrintDocument1.PrintController = New StandardPrintController()
         PrintDocument1.Print()
       End If
     Catch ex As Exception
