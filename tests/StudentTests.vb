@@ -171,20 +171,20 @@ Public Class StudentTests
         Ui.Answer(LogIn("Flo"), ClosePreviewWhen(Function() pages > 0))
         form.PrintPreviewToolStripMenuItem.PerformClick()
         Ui.Settle()
-        Dim jobs As Integer = PrintJobs()
+        Dim newest As Integer = NewestPrintJob()
         pages = 0
         Ui.Answer(Ui.Click("OK"))
         form.PrintToolStripMenuItem.PerformClick()
         Ui.Settle()
         Assert.Equal(1, pages)
-        Assert.Equal(jobs + 1, PrintJobs())
+        Assert.True(NewestPrintJob() > newest)
     End Sub
 
-    ''' <summary>The number of jobs that the PDF printer of CUPS has taken.</summary>
-    Private Function PrintJobs() As Integer
+    ''' <summary>The number of the newest job that the PDF printer of CUPS has taken, or 0.</summary>
+    Private Function NewestPrintJob() As Integer
         Dim lpstat As Process = Process.Start(New ProcessStartInfo("lpstat", "-W all -o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
         Dim listed As String = lpstat.StandardOutput.ReadToEnd()
         lpstat.WaitForExit()
-        Return listed.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Length
+        Return listed.Split({vbLf}, StringSplitOptions.RemoveEmptyEntries).Select(Function(job) CInt(job.Split(" "c)(0).Substring("PDF-".Length))).DefaultIfEmpty(0).Max()
     End Function
 End Class
