@@ -194,6 +194,7 @@ Public Class ExerciseTests
     <Fact>
     Public Sub NewCourse_LoadsTheChosenCourseOrKeepsTheOldOne()
         Dim form = Start()
+        StartExercise(form, 1)
         Ui.Answer(Ui.Click("CancelButn"))
         form.NewCourseToolStripMenuItem.PerformClick()
         Ui.Settle()
@@ -211,6 +212,7 @@ Public Class ExerciseTests
         Assert.Equal("Touch Typing - Using Course02 - Short words", form.Text)
         Assert.Equal(1, ExerNum)
         Assert.Equal("It is the tie; let the kite sit;" & vbCrLf, form.DisplayExercise.Text)
+        Assert.Equal(Control.DefaultBackColor, form.ButtonS.BackColor)   ' Course01's keys are put out
     End Sub
 
     <Fact>

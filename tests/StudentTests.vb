@@ -39,6 +39,7 @@ Public Class StudentTests
                            "03-12-2026,  11:30 AM,Test:Home Keys Test,56,1,20,20",
                            "04-12-2026, 12:00 PM,4,100"})
         Dim form = Start()
+        StartExercise(form, 4)
         Ui.Answer(Ui.Click("CancelButn"))
         form.mnuName.PerformClick()
         Ui.Settle()
@@ -59,6 +60,7 @@ Public Class StudentTests
                      "Errors: 12" & NL & "Speed: 18 words per min" & NL & "Maximum speed: 22 words per min", shown.Single)
         Assert.Equal(2, ExerNum)
         Assert.Equal(Exercise(2), form.DisplayExercise.Text)
+        Assert.Equal(Control.DefaultBackColor, form.ButtonNum0.BackColor)   ' exercise 4's keys are put out
     End Sub
 
     <Fact>

@@ -564,6 +564,8 @@ evrnm:
             End If
             If LastRecord.Length > 0 Then
                 TmpRecord = LastRecord
+                unloadGuideKeys(ShowKeys) ' while ExerNum still names the exercise shown
+                unloadGuideKeys(ExerciseChar)
                 LastResultsForm.ShowDialog()
                 ' StartButtonFlag is set when the login came from the Start button. The exercise
                 ' is then started there instead of here, so it does not start twice.

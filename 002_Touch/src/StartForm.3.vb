@@ -317,6 +317,8 @@ Partial Public Class StartForm
     If CourseName = "" Then
       CourseName = CurrentCourse
     Else
+      unloadGuideKeys(ShowKeys)
+      unloadGuideKeys(ExerciseChar)
       ' read new course
       ReadExercises(CoursesPath & CourseName)
       DisplayExercise.Text = ""
