@@ -194,7 +194,7 @@ Public Class ExerciseTests
     <Fact>
     Public Sub NewCourse_LoadsTheChosenCourseOrKeepsTheOldOne()
         Dim form = Start()
-        StartExercise(form, 1)
+        StartExercise(form, 4)
         Ui.Answer(Ui.Click("CancelButn"))
         form.NewCourseToolStripMenuItem.PerformClick()
         Ui.Settle()
@@ -212,7 +212,7 @@ Public Class ExerciseTests
         Assert.Equal("Touch Typing - Using Course02 - Short words", form.Text)
         Assert.Equal(1, ExerNum)
         Assert.Equal("It is the tie; let the kite sit;" & vbCrLf, form.DisplayExercise.Text)
-        Assert.Equal(Control.DefaultBackColor, form.ButtonS.BackColor)   ' Course01's keys are put out
+        Assert.Equal(Control.DefaultBackColor, form.ButtonNum0.BackColor)   ' Course01's keys are put out
     End Sub
 
     <Fact>
