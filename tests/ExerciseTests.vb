@@ -79,8 +79,9 @@ Public Class ExerciseTests
         Assert.True(TurnsColour(form.ButtonX, Color.Red))
         Ui.Press(form.DisplayExercise, "t")
         Assert.Equal("0", form.Speed.Text)       ' speed shows from the fifth key
+        StartedSecondsAgo(form, 20)
         Ui.Press(form.DisplayExercise, " ")
-        Assert.Equal("2", form.Speed.Text)       ' 5 keys = 1 word, in under a minute: 1 / 0.5
+        Assert.Equal("3", form.Speed.Text)       ' 5 keys = 1 word, in 20 s: 1 / (1/3)
         Assert.Equal(3, form.DisplayExercise.SelectionStart)
     End Sub
 
@@ -121,12 +122,13 @@ Public Class ExerciseTests
     Public Sub Stop_ShowsTheResultsOfTheExercise()
         Dim form = Start()
         StartExercise(form, 1)
+        StartedSecondsAgo(form, 40)
         Ui.Press(form.DisplayExercise, "asdfxx jkl")
         Dim results As New List(Of String)
         Ui.Answer(ReadResults(results))
         form.MnuStopEx.PerformClick()
         Ui.Settle()
-        Assert.Equal({"Results for Exercise Number 1", "10", "2", "80%", "4 words per min"}, results.Take(5))
+        Assert.Equal({"Results for Exercise Number 1", "10", "2", "80%", "3 words per min"}, results.Take(5))   ' 2 words in 40 s
         Assert.Equal("", form.DisplayExercise.Text)
         Assert.Equal(1, ExerNum)
     End Sub

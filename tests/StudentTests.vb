@@ -92,6 +92,7 @@ Public Class StudentTests
         form.mnuName.PerformClick()
         For Each keys In {"asdf", "asdx"}
             StartExercise(form, 1)
+            StartedSecondsAgo(form, 30)   ' 1 word in half a minute: 2 wpm
             Ui.Press(form.DisplayExercise, keys)
             Ui.Answer(ReadResults(New List(Of String)))
             form.StopButton.PerformClick()
@@ -117,6 +118,11 @@ Public Class StudentTests
         form.mnuName.PerformClick()
         Dim preview As String = Nothing, words As String = Nothing, listed As String() = Nothing
         Dim errorsByLine As New List(Of Integer), results As New List(Of String)
+        Dim readResults As Action(Of Form) = Sub(f)
+                                                 Dim result As TestResultsForm = CType(f, TestResultsForm)
+                                                 results.AddRange({result.TestKeystrokes.Text, result.TestErrors.Text, result.TestAccuracy.Text, result.TestSpeed.Text})
+                                                 result.OKButton.PerformClick()
+                                             End Sub
         Ui.Answer(Sub(f)
                       Dim test As TestForm = CType(f, TestForm)
                       listed = test.ListBox1.Items.Cast(Of String).OrderBy(Function(t) t).ToArray()
@@ -125,30 +131,39 @@ Public Class StudentTests
                       preview = test.ViewBox.Text
                       words = test.WordCountLabel.Text
                       test.StartTestButton.PerformClick()
+                      test.TestStartTime = Now.AddSeconds(-115)   ' as if begun 1 min 55 s ago
                       For Each typed In {"all lads ask dad for a salab", "a sad lass has a glass flask"}
                           errorsByLine.Add(test.TestErrors)
                           test.InBox.Text = typed
                           Ui.Raise(test.InBox, "OnKeyUp", New KeyEventArgs(Keys.Enter))
                       Next
-                  End Sub, Sub(f)
-                               Dim result As TestResultsForm = CType(f, TestResultsForm)
-                               results.AddRange({result.TestKeystrokes.Text, result.TestErrors.Text, result.TestAccuracy.Text, result.TestSpeed.Text})
-                               result.OKButton.PerformClick()
-                           End Sub)
+                  End Sub, readResults)
+        form.TestsToolStripMenuItem.PerformClick()
+        Ui.Settle()
+        Ui.Answer(Sub(f)
+                      Dim test As TestForm = CType(f, TestForm)
+                      test.ListBox1.SelectedItem = "HomeKeysTest"
+                      test.StartTestButton.PerformClick()
+                      Ui.Raise(test.InBox, "OnKeyUp", New KeyEventArgs(Keys.Enter))   ' Enter on an empty line, then Finish
+                      test.FinishButton.PerformClick()
+                  End Sub, readResults)
         form.TestsToolStripMenuItem.PerformClick()
         Ui.Settle()
         Assert.Equal({"HomeKeysTest", "QuickFoxTest"}, listed)
         Assert.Equal(File.ReadAllText(Path.Combine(Folder, "Tests", "HomeKeysTest")), preview)
         Assert.Equal("14 words", words)
         Assert.Equal({0, 1}, errorsByLine)
-        Assert.Equal({"56", "1", "98%", "22 words per min"}, results)
-        Assert.Matches("^\d\d-\d\d-\d{4},  \d\d:\d\d [AP]M,Test:Home Keys Test,56,1,22,22$", File.ReadAllLines(Path.Combine(DataFolder, "Student-Dee")).Last)
+        Assert.Equal({"56", "1", "98%", "6 words per min", "0", "0", "100%", "0 words per min"}, results)   ' 11 words in 1 min 55 s
+        Dim records() As String = File.ReadAllLines(Path.Combine(DataFolder, "Student-Dee"))
+        Assert.Matches("^\d\d-\d\d-\d{4},  \d\d:\d\d [AP]M,Test:Home Keys Test,56,1,6,6$", records(1))
+        Assert.EndsWith(",Test:Home Keys Test,0,0,0,0", records(2))
     End Sub
 
     <Fact>
     Public Sub PrintPreview_DrawsTwoPagesForFortyFiveRecordsAndNothingForNone()
         File.WriteAllLines(Path.Combine(DataFolder, "Student-Eve"), {Header}.Concat(
-                           Enumerable.Range(1, 45).Select(Function(n) "01-12-2026, 09:10 AM," & (n Mod 5 + 1) & ",200,10,20,24")))
+                           Enumerable.Range(1, 44).Select(Function(n) "01-12-2026, 09:10 AM," & (n Mod 5 + 1) & ",200,10,20,24")).
+                           Concat({"01-12-2026, 09:20 AM,Test:Home Keys Test,0,0,0,0"}))   ' a test finished with no keystrokes
         Dim form = Start()
         Dim pages As New List(Of Boolean)
         AddHandler form.PrintDocument1.PrintPage, Sub(sender, e) pages.Add(e.HasMorePages)

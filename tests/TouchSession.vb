@@ -56,6 +56,11 @@ Public MustInherit Class TouchSession
         Ui.Settle()
     End Sub
 
+    ''' <summary>Moves the start of the exercise shown back, as if the seconds had passed.</summary>
+    Protected Sub StartedSecondsAgo(ByVal form As StartForm, ByVal seconds As Integer)
+        GetType(StartForm).GetField("ExStartTime", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).SetValue(form, Now.AddSeconds(-seconds))
+    End Sub
+
     ''' <summary>Types the text of an exercise, with no line ends: Touch steps over them.</summary>
     Protected Sub TypeText(ByVal form As StartForm, ByVal text As String)
         Ui.Press(form.DisplayExercise, text.Replace(vbCrLf, ""))

@@ -331,10 +331,10 @@ evrnm:
         DisplayExercise.SelectionStart = CharCount
         DisplayExercise.SelectionLength = 1
 
-        ' A character code exactly 32 above the expected one is taken as the lower-case form of an
-        ' upper-case character. It beeps and gives a Shift hint, but counts no error and does not
+        ' Where an upper-case letter is expected, a character code exactly 32 above it is taken as
+        ' its lower-case form. It beeps and gives a Shift hint, but counts no error and does not
         ' advance, so the same character must be typed again.
-        If AscKeyEntered - Asc(ExerciseChar) = 32 Then ' is key in wrong case = LCase or UCase
+        If AscKeyEntered - Asc(ExerciseChar) = 32 And Char.IsUpper(ExerciseChar, 0) Then ' is key in wrong case = LCase or UCase
             If BeepOnError Then
                 makeSound()
             End If
@@ -416,17 +416,15 @@ evrnm:
         ' Speed is shown only from the fifth keystroke on. Keystrokes counts every press,
         ' including wrong ones.
         If Keystrokes > 4 Then ' after a set number of keystrokes
-            Dim msec As Integer
-            ' Minutes is only the whole-minute part of the elapsed time (0 to 59), not the total
-            ' minutes.
-            msec = (Now - ExStartTime).Minutes
+            Dim msec As Double
+            ' TotalMinutes is the whole elapsed time, seconds and hours included.
+            msec = (Now - ExStartTime).TotalMinutes
 
             Dim KS As Integer
             KS = Keystrokes / 5
-            ' Keystrokes count as words at five per word, and the 0.5 keeps the divisor above zero
-            ' in the first minute. For example, 60 keystrokes within the first minute give KS =
-            ' 12, and 12 / 0.5 = 24 wpm.
-            CurrentWpm = KS / (msec + 0.5)
+            ' Keystrokes count as words at five per word. For example, 60 keystrokes in half a
+            ' minute give KS = 12, and 12 / 0.5 = 24 wpm.
+            CurrentWpm = KS / msec
             If CurrentWpm > MaxWpm Then
                 MaxWpm = CurrentWpm
             End If
@@ -479,6 +477,11 @@ evrnm:
     End Sub
 
     Private Sub StartToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles mnuStartEx.Click
+        ' A login that is required goes through the Start button, which asks for the name first.
+        If ForceLoginOpt And Not LoggedIn Then
+            StartButton.PerformClick()
+            Exit Sub
+        End If
         EnterExNumForm.ShowDialog()
 
         StartFlag = 5

@@ -53,11 +53,11 @@ Partial Public Class StartForm
     NumberOfWords = CInt(NumberOfLetters)
     CurrTime = Now
     TypingPeriod = CurrTime.Subtract(ExStartTime)
-    TotalTypingTime = TotalTypingTime + TypingPeriod.Seconds
+    TotalTypingTime = TotalTypingTime + CInt(TypingPeriod.TotalSeconds)
 
-    ' The 0.5 keeps the divisor above zero when less than a whole minute has passed. E.g. 50 words
-    ' with Minutes = 2 gives 50 / 2.5 = 20 wpm; 10 words under one minute gives 20 wpm.
-    CurrentSpeed = CInt(NumberOfWords / (TypingPeriod.Minutes + 0.5))
+    ' TotalMinutes is the whole time, seconds and hours included. E.g. 50 words in 2 min 30 s
+    ' gives 50 / 2.5 = 20 wpm; 10 words in 30 s gives 20 wpm.
+    CurrentSpeed = CInt(NumberOfWords / TypingPeriod.TotalMinutes)
     ' E.g. 200 keystrokes with 10 errors gives 100 - 5 = 95.
     Accuracy = CInt(Format(100 - ExerciseErrors / Keystrokes * 100, "###.00"))
     StatForm.Label1.Text = "Results for Exercise Number " & ExerNum.ToString
@@ -511,8 +511,8 @@ Partial Public Class StartForm
 
       i = i + 1
       numberofRecords = numberofRecords + 1
-      ' E.g. 200 strokes and 10 errors give 95.
-      accuracy = CInt(Format(100 - (100 * Val(S(4)) / Val(S(3))), "###.00"))
+      ' E.g. 200 strokes and 10 errors give 95. A test with no strokes is divided by 1 and gives 100.
+      accuracy = CInt(Format(100 - (100 * Val(S(4)) / Math.Max(Val(S(3)), 1)), "###.00"))
 
       e.Graphics.DrawString(S(0) & ", " & S(1), printFont, myBrush, 50, yPos)
       Dim title As String
@@ -535,7 +535,7 @@ Partial Public Class StartForm
       e.Graphics.DrawString(S(5), printFont, myBrush, 60 + 570, yPos)
       e.Graphics.DrawString(S(6), printFont, myBrush, 60 + 650, yPos)
       yPos = CInt(yPos + printFont.GetHeight(e.Graphics) + 3)
-      e.Graphics.DrawLine(New Pen(Color.Gray, 1), 50, yPos - 3, 780, yPos - 3)
+      e.Graphics.DrawLine(Pens.Gray, 50, yPos - 3, 780, yPos - 3)
       ' 44 records fit on a page. HasMorePages = True makes PrintDocument1 raise PrintPage again
       ' for the rest.
       If numberofRecords = 44 Then

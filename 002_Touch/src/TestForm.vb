@@ -62,11 +62,12 @@ Public Class TestForm
         tWordCount = CInt(TestKeyStrokes / 5) ' 5 strokes to one word
         tEndTime = DateAndTime.Now ' the end of test time
         tTestTime = tEndTime.Subtract(TestStartTime)  ' find test duration
-        ' Minutes is only the minutes component (0 to 59), not total minutes. The 0.5 keeps the
-        ' divisor above zero. For example, 50 words in 2 min 40 s gives 50 / 2.5 = 20 WPM.
-        tWPM = CInt(tWordCount / (tTestTime.Minutes + 0.5)) ' avoiding zero
-        ' For example, 10 errors in 200 keystrokes gives 100 - 5 = 95.
-        Dim tAccuracy As Integer = CInt(Format(100 - CDbl(TestErrors) / CDbl(TestKeyStrokes) * 100, "###.00"))
+        ' TotalMinutes is the whole test time, seconds and hours included. For example, 50 words in
+        ' 2 min 30 s gives 50 / 2.5 = 20 WPM.
+        tWPM = CInt(tWordCount / tTestTime.TotalMinutes)
+        ' For example, 10 errors in 200 keystrokes gives 100 - 5 = 95. With no keystrokes the
+        ' divisor is 1, so no errors gives 100.
+        Dim tAccuracy As Integer = CInt(Format(100 - CDbl(TestErrors) / Math.Max(CDbl(TestKeyStrokes), 1) * 100, "###.00"))
         TestResultsForm.TestKeystrokes.Text = CStr(TestKeyStrokes)
         TestResultsForm.TestErrors.Text = CStr(TestErrors)
         TestResultsForm.TestAccuracy.Text = CStr(tAccuracy) & "%"
