@@ -12,6 +12,7 @@ Public Class ConfigTests
 
     Public Sub New()
         File.Delete(IniFile)
+        Ui.Messages.Clear()
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -86,6 +87,13 @@ Public Class ConfigTests
         Ui.Raise(form.PictureBox1, "OnClick", EventArgs.Empty)
         form.RepeatNumNumericUpDown.Value = 4
         form.ForceLoginCheckBox.Checked = True
+        form.appStartPath = Path.Combine(Folder, "Missing")   ' a program folder that cannot be written
+        Ui.Answer(Ui.OK)
+        form.SaveButton.PerformClick()
+        Ui.Settle()
+        Assert.Contains("Touch.ini", Ui.Messages.Single)
+        Assert.False(form.IsDisposed)
+        form.appStartPath = Folder
         form.SaveButton.PerformClick()
         Ui.Settle()
         Assert.True(form.IsDisposed)
@@ -141,7 +149,15 @@ Public Class ConfigTests
         Ui.Answer(Ui.OK)
         form.CoursesPathTextBox.Text = Folder & "\Missing"
         Ui.Settle()
-        Assert.StartsWith("Courses location " & Folder & "\Missing not found", Ui.Messages.Last)
+        Assert.StartsWith("Courses location " & Folder & "\Missing not found", Ui.Messages.Single)
+        form.CoursesPathTextBox.Focus()
+        form.CoursesPathTextBox.Text = Folder
+        For Each typed As Char In "\Courses"   ' typed in the box: the paths on the way are not reported
+            form.CoursesPathTextBox.AppendText(typed)
+        Next
+        Ui.Settle()
+        Assert.Equal({"Course01", "Course02"}, form.CrsListBox.Items.Cast(Of String).OrderBy(Function(s) s))
+        Assert.Single(Ui.Messages)
     End Sub
 
     <Fact>

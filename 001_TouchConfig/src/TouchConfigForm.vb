@@ -108,7 +108,7 @@ Public Class TouchConfigForm
             For Each CrsSelect In CrsListBox.Items
                 ' The match ignores case. FindStringExact also ignores case and returns the first
                 ' matching index.
-                If (CrsSelect.ToString.ToUpper = CourseName.ToUpper) Then
+                If (CrsSelect.ToString.ToUpper = UCase(CourseName)) Then
                     IndexNo = CrsListBox.FindStringExact(CrsSelect.ToString())
                     If (IndexNo >= 0) Then
                         CrsListBox.SetSelected(IndexNo, True)
@@ -129,6 +129,11 @@ Public Class TouchConfigForm
         FileNum = FreeFile()
         ' Output mode creates the file or replaces all of its contents.
         FileOpen(FileNum, ini_path, OpenMode.Output) 'Open Touch.ini file
+        ' A file that cannot be opened is reported and the dialog stays open, so nothing is lost.
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description, MsgBoxStyle.Exclamation, Text)
+            Exit Sub
+        End If
 
         PrintLine(FileNum, "[Touch Typing Options]")
         PrintLine(FileNum, "UsageMode=" & UsageModeComboBox.Text)
@@ -298,10 +303,10 @@ Public Class TouchConfigForm
     End Sub
 
     Private Sub CoursesPathTextBox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CoursesPathTextBox.TextChanged
-        ' Load Courses into the CoursesListBox
+        ' Load Courses into the CoursesListBox. A path being typed in the box is not reported.
         If System.IO.Directory.Exists(CoursesPathTextBox.Text) Then
             GetFiles(CrsListBox, CoursesPathTextBox.Text)
-        Else
+        ElseIf Not CoursesPathTextBox.Focused Then
             MessageBox.Show("Courses location " & CoursesPathTextBox.Text & " not found !!  See your Configuration options and make appropriate corrections to the Courses Path.", "Typing Courses", MessageBoxButtons.OK, MessageBoxIcon.Information)
         End If
     End Sub
