@@ -416,15 +416,15 @@ evrnm:
         ' Speed is shown only from the fifth keystroke on. Keystrokes counts every press,
         ' including wrong ones.
         If Keystrokes > 4 Then ' after a set number of keystrokes
-            Dim msec As Double
+            Dim ElapsedMinutes As Double
             ' TotalMinutes is the whole elapsed time, seconds and hours included.
-            msec = (Now - ExStartTime).TotalMinutes
+            ElapsedMinutes = (Now - ExStartTime).TotalMinutes
 
             Dim KS As Integer
             KS = Keystrokes / 5
             ' Keystrokes count as words at five per word. For example, 60 keystrokes in half a
             ' minute give KS = 12, and 12 / 0.5 = 24 wpm.
-            CurrentWpm = KS / msec
+            CurrentWpm = KS / ElapsedMinutes
             If CurrentWpm > MaxWpm Then
                 MaxWpm = CurrentWpm
             End If

@@ -184,19 +184,19 @@ Partial Public Class StartForm
     ' this sub deals with key errors detected in charhandler
     ' the sequence is black, red, black..
     'flash red so that user sees key is wrong
-    Static Sone As Integer
-    Select Case Sone
+    Static FlashStep As Integer
+    Select Case FlashStep
       Case 0
         ShowErrorKey(Me.keyEntered, DefaultBackColor)
       Case 1
         ShowErrorKey(Me.keyEntered, Color.Red)
       Case 2
         ShowErrorKey(Me.keyEntered, DefaultBackColor)
-        Sone = -1
+        FlashStep = -1
         Timer1.Enabled = False
     End Select
 
-    Sone = Sone + 1
+    FlashStep = FlashStep + 1
 
   End Sub
 
@@ -215,20 +215,20 @@ Partial Public Class StartForm
     Dim ErrorKeyName As String
     ' Same three-tick flash as Timer1_Tick, but on the caps key. The step is kept in a separate
     ' static so the flashes don't interfere.
-    Static Stwo As Integer
+    Static FlashStep As Integer
 
     ErrorKeyName = "caps"
-    Select Case Stwo
+    Select Case FlashStep
       Case 0
         ShowErrorKey(ErrorKeyName, DefaultBackColor)
       Case 1
         ShowErrorKey(ErrorKeyName, Color.Red)
       Case 2
         ShowErrorKey(ErrorKeyName, DefaultBackColor)
-        Stwo = -1
+        FlashStep = -1
         Me.CapsTimer.Enabled = False
     End Select
-    Stwo = Stwo + 1
+    FlashStep = FlashStep + 1
 
   End Sub
 
@@ -240,19 +240,19 @@ Partial Public Class StartForm
 
     Dim ErrorKeyName As String
     ' Same three-tick flash on the shift key, with its own static step.
-    Static Sthree As Integer
+    Static FlashStep As Integer
     ErrorKeyName = "shift"
-    Select Case Sthree
+    Select Case FlashStep
       Case 0
         ShowErrorKey(ErrorKeyName, DefaultBackColor)
       Case 1
         ShowErrorKey(ErrorKeyName, Color.Red)
       Case 2
         ShowErrorKey(ErrorKeyName, DefaultBackColor)
-        Sthree = -1
+        FlashStep = -1
         ShiftTimer.Enabled = False
     End Select
-    Sthree = Sthree + 1
+    FlashStep = FlashStep + 1
   End Sub
 
 

@@ -206,11 +206,11 @@ Public Class TestForm
     End Sub
 
     ''' <summary>
-    ''' Scores one line and returns the number of user characters that did not match. cErrors counts
-    ''' matches, so the result is userText length minus cErrors. An empty userText returns 0.
+    ''' Scores one line and returns the number of user characters that did not match: the userText
+    ''' length minus cMatches. An empty userText returns 0.
     ''' </summary>
     Private Function AnalizeTestLine(ByVal sourceText As String, ByVal userText As String) As Integer
-        Dim i As Integer, maxchars As Integer, j As Integer, cErrors As Integer = 0, k As Integer = 0, x As Integer
+        Dim i As Integer, maxchars As Integer, j As Integer, cMatches As Integer = 0, k As Integer = 0, x As Integer
         Dim NumMistype As Integer
         maxchars = userText.Length
         ' loop through user text string
@@ -230,12 +230,12 @@ Loop3: ' key check loop
             ' Scoring stops when either pointer passes the user text length, so source text beyond
             ' what was typed is never counted.
             If i > maxchars Or j > maxchars Then
-                Return CInt(maxchars - cErrors)
+                Return CInt(maxchars - cMatches)
             End If
             ' keystroke/char match
             If Mid(userText, i, 1) = Mid(sourceText, j, 1) Then
                 ' good stroke
-                cErrors += 1
+                cMatches += 1
                 GoTo Loop2
             End If
             ' checking for first internal letter tx: watre for water
@@ -244,7 +244,7 @@ Loop3: ' key check loop
                     ' clear tx error
                     i += 1
                     j += 1
-                    cErrors += 1
+                    cMatches += 1
                     GoTo Loop2
                 End If
             End If
@@ -294,7 +294,7 @@ Loop3: ' key check loop
                 Exit Do
             End If
         Loop
-        Return CInt(maxchars - cErrors)
+        Return CInt(maxchars - cMatches)
 
     End Function
 
