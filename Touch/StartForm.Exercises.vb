@@ -527,8 +527,7 @@ evrnm:
 
     Private Sub ConfigurationOptionsToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ConfigurationOptionsToolStripMenuItem.Click
         If IO.File.Exists(AppStartPath & "TouchConfig.exe") Then
-            Dim p As Process
-            p = Process.Start(AppStartPath & "TouchConfig.exe")
+            Process.Start(AppStartPath & "TouchConfig.exe")
         Else
             MessageBox.Show("TouchConfig.exe not found !!!" + NL + _
                             "Should be in the same folder as Touch.exe.  It has probably been moved to some other location!", _

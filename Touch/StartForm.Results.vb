@@ -46,11 +46,9 @@ Partial Public Class StartForm
     Dim TypingPeriod As TimeSpan
     Dim CurrTime As Date
     Dim NumberOfWords As Integer
-    Dim NumberOfLetters As Double
 
     ' Five keystrokes count as one word, e.g. 250 keystrokes give 50 words.
-    NumberOfLetters = (Keystrokes / 5)
-    NumberOfWords = CInt(NumberOfLetters)
+    NumberOfWords = CInt(Keystrokes / 5)
     CurrTime = Now
     TypingPeriod = CurrTime.Subtract(ExStartTime)
     TotalTypingTime = TotalTypingTime + CInt(TypingPeriod.TotalSeconds)
@@ -348,12 +346,11 @@ Partial Public Class StartForm
     Try
       If File.Exists(StudentFileName) Then
         record.Clear()
-        Dim buf As String
         Dim sr As StreamReader
         sr = New StreamReader(StudentFileName)
 
         'read the header, discard information
-        buf = sr.ReadLine()
+        sr.ReadLine()
         While sr.EndOfStream = False
           record.Add(sr.ReadLine)
           ' NoRecords stays True when the file is missing or holds only the header.
@@ -426,14 +423,13 @@ Partial Public Class StartForm
         'print the Student "record"
         StudentFileName = DataPath & "Student-" & StudentName
         Dim NoRecords As Boolean = True
-        Dim buf As String
         Dim sr As StreamReader
         If File.Exists(StudentFileName) Then
           record.Clear()
           sr = New StreamReader(StudentFileName)
 
           'read the header, discard information
-          buf = sr.ReadLine()
+          sr.ReadLine()
           While sr.EndOfStream = False
             record.Add(sr.ReadLine)
             NoRecords = False
@@ -642,7 +638,7 @@ Partial Public Class StartForm
   Private Sub FullDocumentationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles FullDocumentationToolStripMenuItem.Click
     ' read the pdf
     If File.Exists(AppStartPath & "Touch80.pdf") Then
-      Dim myProcess As Process = Process.Start(AppStartPath & "Touch80.pdf")
+      Process.Start(AppStartPath & "Touch80.pdf")
     End If
   End Sub
   Private Sub DocumentationToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DocumentationToolStripMenuItem.Click

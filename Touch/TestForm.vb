@@ -67,7 +67,7 @@ Public Class TestForm
         tWPM = CInt(tWordCount / tTestTime.TotalMinutes)
         ' For example, 10 errors in 200 keystrokes gives 100 - 5 = 95. With no keystrokes the
         ' divisor is 1, so no errors gives 100.
-        Dim tAccuracy As Integer = CInt(Format(100 - CDbl(TestErrors) / Math.Max(CDbl(TestKeyStrokes), 1) * 100, "###.00"))
+        Dim tAccuracy As Integer = CInt(Format(100 - TestErrors / Math.Max(TestKeyStrokes, 1) * 100, "###.00"))
         TestResultsForm.TestKeystrokes.Text = CStr(TestKeyStrokes)
         TestResultsForm.TestErrors.Text = CStr(TestErrors)
         TestResultsForm.TestAccuracy.Text = CStr(tAccuracy) & "%"
@@ -230,7 +230,7 @@ Loop3: ' key check loop
             ' Scoring stops when either pointer passes the user text length, so source text beyond
             ' what was typed is never counted.
             If i > maxchars Or j > maxchars Then
-                Return CInt(maxchars - cMatches)
+                Return maxchars - cMatches
             End If
             ' keystroke/char match
             If Mid(userText, i, 1) = Mid(sourceText, j, 1) Then
@@ -294,7 +294,7 @@ Loop3: ' key check loop
                 Exit Do
             End If
         Loop
-        Return CInt(maxchars - cMatches)
+        Return maxchars - cMatches
 
     End Function
 
