@@ -591,7 +591,7 @@ Partial Public Class StartForm
       keybd_event(VK_CAPITAL, 0, 0, 0)
 
       'toggle off
-      keybd_event(VK_CAPITAL, 0, 2, 0)
+      keybd_event(VK_CAPITAL, 0, KEYEVENTF_KEYUP, 0)
 
     End If
   End Sub
@@ -605,7 +605,7 @@ Partial Public Class StartForm
       keybd_event(VK_NUMLOCK, 0, 0, 0)
 
       'toggle off
-      keybd_event(VK_NUMLOCK, 0, 2, 0)
+      keybd_event(VK_NUMLOCK, 0, KEYEVENTF_KEYUP, 0)
 
     End If
   End Sub
